@@ -1,10 +1,3 @@
-Imports System.Data
-Imports System.IO
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports System.Xml.Schema
-Imports System.Xml.Serialization
-Imports Xunit
-
 Public Class SystemDataBaseDataSetTests
 
     <Fact>

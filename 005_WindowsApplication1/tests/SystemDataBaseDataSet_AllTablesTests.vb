@@ -1,10 +1,3 @@
-Imports System.Data
-Imports System.IO
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports System.Xml.Schema
-Imports System.Xml.Serialization
-Imports Xunit
-
 Public Class SystemDataBaseDataSet_AllTablesTests
 
     Private Shared Function NewSchool(ds As SystemDataBaseDataSet_AllTables, id As Integer) As SystemDataBaseDataSet_AllTables.SchoolRow

@@ -1,7 +1,3 @@
-Imports System.Data
-Imports System.IO
-Imports WindowsApplication1
-
 ' Keeps a list of schools in an XML file through the SystemDataSet data set.
 Module Program
     Function Main(args As String()) As Integer
