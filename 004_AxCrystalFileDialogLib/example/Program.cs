@@ -7,6 +7,8 @@ using CrystalFileDialogLib;
 // Logs on with the Enterprise logon control, then opens a file and saves one through the file dialog control.
 // It does the ActiveX host's part and no more: it hands each wrapper its control and connects the dialog's events.
 static class Program {
+	const string Filters = "XML files (*.xml)|*.xml|All files (*.*)|*.*";
+
 	static int Main(string[] args) {
 		if (args.Length < 3) {
 			Console.WriteLine("usage: ControlsExample <user> <aps> <folder>");
@@ -30,7 +32,7 @@ static class Program {
 			return true;
 		};
 
-		string path = dialog.Open(0, "Open a report", "XML files (*.xml)|*.xml|All files (*.*)|*.*", "xml", "", args[2], 1, 0, 0, 0);
+		string path = dialog.Open(0, "Open a report", Filters, "xml", "", args[2], 1, 0, 0, 0);
 		Console.WriteLine("Opened: " + path);
 		Console.WriteLine("FileName: " + dialog.FileName);
 		Console.WriteLine("PathName: " + dialog.PathName);
@@ -38,7 +40,7 @@ static class Program {
 		Console.WriteLine("ReadOnly: " + dialog.ReadOnly);
 
 		string docName, folder;
-		dialog.SaveAs(0, "Save the report", "XML files (*.xml)|*.xml|All files (*.*)|*.*", "xml", "report.xml", args[2], 1, 0, 0, 0, out docName, out folder);
+		dialog.SaveAs(0, "Save the report", Filters, "xml", "report.xml", args[2], 1, 0, 0, 0, out docName, out folder);
 		Console.WriteLine("Saved as: " + docName);
 		Console.WriteLine("Folder: " + folder);
 		Console.WriteLine("Overwrite: " + dialog.Overwrite);

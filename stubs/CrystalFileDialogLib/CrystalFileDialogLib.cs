@@ -1,7 +1,5 @@
 // Stand-in for the Crystal file dialog COM type library (CrystalFileDialogLib), which can't be had here:
 // its types as AxCrystalFileDialogLib calls them, with only the members it calls.
-using System;
-
 namespace CrystalFileDialogLib {
 
 	public interface ISFileDialogEx {
