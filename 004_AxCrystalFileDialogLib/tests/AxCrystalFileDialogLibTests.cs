@@ -61,8 +61,13 @@ public class AxCrystalFileDialogLibTests : IDisposable {
 	}
 
 	[Fact]
-	public void OpenCancelledReturnsAnEmptyString() {
+	public void OpenCancelledReturnsAnEmptyStringAndForgetsTheEarlierChoice() {
+		Open("");
 		Assert.Equal("", Open(null));
+		Assert.Null(dialog.PathName);
+		Assert.Null(dialog.FileName);
+		Assert.Null(dialog.SelectedObject);
+		Assert.False(dialog.Overwrite);
 	}
 
 	[Fact]

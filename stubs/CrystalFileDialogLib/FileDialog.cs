@@ -75,6 +75,12 @@ namespace CrystalFileDialogLib {
 			dialog.InitialDirectory = initialDir;
 			dialog.FilterIndex = filterIndex;
 			if (dialog.ShowDialog(Control.FromHandle(new IntPtr(hParentWnd))) != DialogResult.OK) {
+				// No file was chosen, so nothing of an earlier choice stays.
+				PathName = null;
+				FileName = null;
+				SelectedObject = null;
+				Overwrite = false;
+				ReadOnly = false;
 				return false;
 			}
 			OpenFileDialog openDialog = dialog as OpenFileDialog;
