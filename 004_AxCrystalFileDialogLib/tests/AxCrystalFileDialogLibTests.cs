@@ -32,18 +32,19 @@ public class AxCrystalFileDialogLibTests : IDisposable {
 		host.GetType().GetMethod("AttachInterfaces", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(host, null);
 	}
 
-	// Answers the dialog with that title as a person would: types the text and presses Return, or presses Escape for null.
-	// A dialog with another title is never answered but cancelled after a while.
+	// Answers the dialog with that title as a person would (answer.sh): types the text and presses Return, or presses Escape for null.
+	// The caller stops it once the dialog has closed.
 	private static Process Answer(string title, string typed) {
-		string keys = typed == null ? "key Escape" : (typed.Length > 0 ? "type --delay 20 '" + typed + "' && xdotool " : "") + "key Return";
-		string script = "timeout 20 xdotool search --sync --name '^" + title + "$' >/dev/null && sleep 0.5 && xdotool " + keys + " || xdotool key Escape";
-		return Process.Start(new ProcessStartInfo("bash", "-c \"" + script + "\"") { UseShellExecute = false });
+		string script = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "answer.sh");
+		Process person = Process.Start(new ProcessStartInfo("bash", "\"" + script + "\" \"" + title + "\"" + (typed == null ? "" : " \"" + typed + "\"")) { UseShellExecute = false, RedirectStandardOutput = true });
+		person.StandardOutput.ReadLine();
+		return person;
 	}
 
 	private string Open(string typed) {
 		using (Process person = Answer("Open a report", typed)) {
 			string path = dialog.Open(0, "Open a report", Filters, "xml", "in", folder, 2, 0, 4, 0);
-			person.WaitForExit();
+			person.Kill();
 			return path;
 		}
 	}
@@ -75,7 +76,7 @@ public class AxCrystalFileDialogLibTests : IDisposable {
 		string docName, parentFolder;
 		using (Process person = Answer("Save the report", "in")) {
 			dialog.SaveAs(0, "Save the report", Filters, "xml", "report.xml", folder, 2, 0, 4, 0, out docName, out parentFolder);
-			person.WaitForExit();
+			person.Kill();
 		}
 		Assert.Equal("in.xml", docName);
 		Assert.Equal(folder, parentFolder);
