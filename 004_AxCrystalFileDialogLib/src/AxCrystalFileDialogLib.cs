@@ -4,7 +4,6 @@ using System.ComponentModel;
 using System.Windows.Forms;
 using System.Runtime.InteropServices;
 using System.Runtime.CompilerServices;
-using WFC = System.Windows.Forms.Control;
 using CrystalFileDialogLib;
 
 
@@ -279,21 +278,21 @@ namespace AxCrystalFileDialogLib {
 				eventMulticaster = new AxFileDialogEventMulticaster(this);
 				cookie = new AxHost.ConnectionPointCookie(this.ocx, eventMulticaster, typeof(CrystalFileDialogLib._ISFileDialogEvents));
 			}
-			catch (System.Exception t) {
+			catch (System.Exception) {
 			}
 		}
 		protected override void DetachSink() {
 			try {
 				cookie.Disconnect();
 			}
-			catch (System.Exception t) {
+			catch (System.Exception) {
 			}
 		}
 		protected override void AttachInterfaces() {
 			try {
 				ocx = (CrystalFileDialogLib.ISFileDialogEx) this.GetOcx();
 			}
-			catch (System.Exception t) {
+			catch (System.Exception) {
 			}
 		}
 		internal bool RaiseOnOnSelectionChanged (object sender, AxCrystalFileDialogLib._ISFileDialogEvents_OnSelectionChangedEvent e) {
@@ -321,7 +320,7 @@ namespace AxCrystalFileDialogLib {
 		public AxFileDialogEventMulticaster(AxFileDialog parent) {
 			this.parent = parent;
 		}
-		public virtual bool OnSelectionChanged(System.Int32 selectedPageID, ref System.Object pvSelectedObject) {;
+		public virtual bool OnSelectionChanged(System.Int32 selectedPageID, ref System.Object pvSelectedObject) {
 			AxCrystalFileDialogLib._ISFileDialogEvents_OnSelectionChangedEvent e = new AxCrystalFileDialogLib._ISFileDialogEvents_OnSelectionChangedEvent(selectedPageID, pvSelectedObject);
 			bool result = this.parent.RaiseOnOnSelectionChanged(parent, e);
 			pvSelectedObject = e.pvSelectedObject;
@@ -548,21 +547,21 @@ namespace AxCrystalFileDialogLib {
 				eventMulticaster = new AxEnterpriseLogonControlEventMulticaster(this);
 				cookie = new AxHost.ConnectionPointCookie(this.ocx, eventMulticaster, typeof(CrystalFileDialogLib._ISEnterpriseLogonControlEvents));
 			}
-			catch (System.Exception t) {
+			catch (System.Exception) {
 			}
 		}
 		protected override void DetachSink() {
 			try {
 				cookie.Disconnect();
 			}
-			catch (System.Exception t) {
+			catch (System.Exception) {
 			}
 		}
 		protected override void AttachInterfaces() {
 			try {
 				ocx = (CrystalFileDialogLib.ISEnterpriseLogonControl) this.GetOcx();
 			}
-			catch (System.Exception t) {
+			catch (System.Exception) {
 			}
 		}
 	}
