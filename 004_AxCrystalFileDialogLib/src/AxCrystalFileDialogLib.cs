@@ -232,8 +232,7 @@ namespace AxCrystalFileDialogLib {
 			{
 				throw new AxHost.InvalidActiveXStateException("Open", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			System.String  result = this.ocx.Open(hParentWnd, bsTitle, bsFilters, bsDefExt, bsInitFileName, bsInitialDir, nFilterIndex, flags, nInitPageID, nShowPages);
-			return result;
+			return this.ocx.Open(hParentWnd, bsTitle, bsFilters, bsDefExt, bsInitFileName, bsInitialDir, nFilterIndex, flags, nInitPageID, nShowPages);
 		}
 
 		/// <summary>
@@ -258,8 +257,7 @@ namespace AxCrystalFileDialogLib {
 			{
 				throw new AxHost.InvalidActiveXStateException("AddPage", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			System.Int32  result = this.ocx.AddPage(pInfo);
-			return result;
+			return this.ocx.AddPage(pInfo);
 		}
 		
 		/// <summary>
@@ -270,8 +268,7 @@ namespace AxCrystalFileDialogLib {
 			{
 				throw new AxHost.InvalidActiveXStateException("get_ChildControl", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			CrystalFileDialogLib.ISFileDialogChildControl  result = this.ocx.get_ChildControl(ctlID);
-			return result;
+			return this.ocx.get_ChildControl(ctlID);
 		}
 		protected override void CreateSink() {
 			try {
@@ -539,8 +536,7 @@ namespace AxCrystalFileDialogLib {
 			{
 				throw new AxHost.InvalidActiveXStateException("Logon", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			System.Object  result = this.ocx.Logon();
-			return result;
+			return this.ocx.Logon();
 		}
 		protected override void CreateSink() {
 			try {
