@@ -14,15 +14,15 @@ namespace AxCrystalFileDialogLib {
 		private CrystalFileDialogLib.ISFileDialogEx  ocx;
 		private AxFileDialogEventMulticaster eventMulticaster = null;
 		private AxHost.ConnectionPointCookie cookie;
-		private _ISFileDialogEvents_OnSelectionChangedEventHandler _ISFileDialogEvents_OnSelectionChangedEvent = null;
+		private _ISFileDialogEvents_OnSelectionChangedEventHandler onSelectionChanged = null;
 		public  event _ISFileDialogEvents_OnSelectionChangedEventHandler OnSelectionChanged {
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			add {
-				_ISFileDialogEvents_OnSelectionChangedEvent  = (_ISFileDialogEvents_OnSelectionChangedEventHandler)System.Delegate.Combine(_ISFileDialogEvents_OnSelectionChangedEvent , value);
+				onSelectionChanged  = (_ISFileDialogEvents_OnSelectionChangedEventHandler)System.Delegate.Combine(onSelectionChanged , value);
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove {
-				_ISFileDialogEvents_OnSelectionChangedEvent  = (_ISFileDialogEvents_OnSelectionChangedEventHandler)System.Delegate.Remove(_ISFileDialogEvents_OnSelectionChangedEvent , value);
+				onSelectionChanged  = (_ISFileDialogEvents_OnSelectionChangedEventHandler)System.Delegate.Remove(onSelectionChanged , value);
 			}
 		}
 		public AxFileDialog() : base("cde64e8e-6975-4c88-b3c6-db549f2981b6") {
@@ -293,8 +293,8 @@ namespace AxCrystalFileDialogLib {
 			}
 		}
 		internal bool RaiseOnOnSelectionChanged (object sender, AxCrystalFileDialogLib._ISFileDialogEvents_OnSelectionChangedEvent e) {
-			if (_ISFileDialogEvents_OnSelectionChangedEvent != null) {
-				return _ISFileDialogEvents_OnSelectionChangedEvent(sender, e);
+			if (onSelectionChanged != null) {
+				return onSelectionChanged(sender, e);
 			}
 			return (false);
 		}
